@@ -41,6 +41,7 @@ Public Class frmSytazaSync
             CopiedFiles.Items.Clear()
             DirSync(Source)
             DelDes(Des)
+            DelFile(Des)
             CopiedFiles.Items.Add("Synchronize Done!")
         Catch ex As Exception
             MsgBox("Synchronize failed!!!")
@@ -145,6 +146,8 @@ Public Class frmSytazaSync
 
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        ' Under Mono only closing re-enables the window beneath a modal form; Dispose alone leaves it disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

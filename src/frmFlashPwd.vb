@@ -25,6 +25,8 @@ Public Class frmFlashPwd
             MsgBox("Not recognised")
             Exit Sub
         End If
+        ' Under Mono only closing re-enables the window beneath a modal form; Dispose alone leaves it disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -25,6 +25,8 @@ Public Class frmFlashPwdChange
             End If
         End If
         MsgBox("Password successfully changed.")
+        ' Under Mono only closing re-enables the window beneath a modal form; Dispose alone leaves it disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 
